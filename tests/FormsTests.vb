@@ -1,0 +1,95 @@
+' Module1's settings and the current directory are shared by all the forms: these tests stay in one
+' class, so that they run one at a time, each in a new directory.
+Public Class FormsTests
+
+    Public Sub New()
+        NewDirectory()
+    End Sub
+
+    Private Shared Sub NewDirectory()
+        Environment.CurrentDirectory = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
+    End Sub
+
+    ' Shows a new main window, which loads its settings from cdc.ini when ini is given.
+    Private Shared Function Shown(Optional ByVal ini As String = Nothing) As Form
+        If ini IsNot Nothing Then IO.File.WriteAllText("cdc.ini", ini & Environment.NewLine)
+        Dim f As New WindowsApplication1.Form1()
+        f.Show()
+        Return f
+    End Function
+
+    ' Clicks the button of f that opens the dialog named, and works the dialog while it is shown.
+    Private Shared Sub Dialog(ByVal f As Form, ByVal button As String, ByVal dialogName As String, ByVal work As Action(Of Form))
+        Dim err As Exception = Nothing
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               t.Stop()
+                               Dim d As Form = Application.OpenForms(dialogName)
+                               Try
+                                   work(d)
+                               Catch ex As Exception
+                                   err = ex
+                               Finally
+                                   If d IsNot Nothing AndAlso d.Visible Then d.Close()
+                               End Try
+                           End Sub
+        t.Start()
+        CType(f.Controls(button), Button).PerformClick()
+        t.Dispose()
+        If err IsNot Nothing Then Throw New Exception("in " & dialogName, err)
+    End Sub
+
+    ' What Form3 shows: the odds format button in blue, the smallest stake and the accuracy checked.
+    Private Shared Function Settings(ByVal d As Form) As String
+        Dim st As String = If(d.Controls("Button1").BackColor = Color.DodgerBlue, "Decimal", "Fractional")
+        For Each n As String In {"RadioButton1", "RadioButton2", "RadioButton3"}
+            If CType(d.Controls(n), RadioButton).Checked Then st += " " & n
+        Next
+        Return st & " " & d.Controls("TextBox1").Text
+    End Function
+
+    Private Shared Function Saved() As String
+        Return IO.File.ReadAllText("cdc.ini").TrimEnd()
+    End Function
+
+    <Fact>
+    Public Sub SettingsAreSavedAndReadBack()
+        Dim shownFirst As String = "", shownAgain As String = ""
+        Dim f As Form = Shown()
+        Dialog(f, "Button2", "Form3", Sub(d)
+                                          shownFirst = Settings(d)
+                                          CType(d.Controls("Button2"), Button).PerformClick()
+                                          d.Controls("TextBox1").Text = ".5"
+                                          CType(d.Controls("RadioButton3"), RadioButton).Checked = True
+                                          CType(d.Controls("Button3"), Button).PerformClick()
+                                      End Sub)
+        Assert.Equal("Decimal RadioButton1 0.1", shownFirst)
+        Assert.Equal("20.5     3", Saved())
+        ' A mistake keeps the smallest stake saved before.
+        Dialog(f, "Button2", "Form3", Sub(d)
+                                          d.Controls("TextBox1").Text = "abc"
+                                          CType(d.Controls("Button3"), Button).PerformClick()
+                                      End Sub)
+        f.Close()
+        Assert.Equal("20.5     3", Saved())
+        ' A main window loaded where there is no cdc.ini goes back to the defaults; the next one reads the file.
+        Dim dir As String = Environment.CurrentDirectory
+        NewDirectory()
+        Shown().Close()
+        Environment.CurrentDirectory = dir
+        f = Shown()
+        Dialog(f, "Button2", "Form3", Sub(d) shownAgain = Settings(d))
+        f.Close()
+        Assert.Equal("Fractional RadioButton3 0.5", shownAgain)
+    End Sub
+
+    <Fact>
+    Public Sub HelpShowsTheHelpText()
+        Dim text As String = ""
+        Dim f As Form = Shown()
+        Dialog(f, "Button3", "Form2", Sub(d) text = d.Controls("RichTextBox1").Text)
+        f.Close()
+        Assert.StartsWith(" Help", text)
+        Assert.Contains("dutch your selections so payouts are the same", text)
+    End Sub
+End Class
