@@ -92,4 +92,75 @@ Public Class FormsTests
         Assert.StartsWith(" Help", text)
         Assert.Contains("dutch your selections so payouts are the same", text)
     End Sub
+
+    ' Loads a main window with cdc.ini holding ini, types the total stake and the prices, and clicks Calculate.
+    Private Shared Function Calculated(ByVal ini As String, ByVal total As String, ByVal ParamArray prices() As String) As Form
+        Dim f As Form = Shown(ini)
+        Calculate(f, total, prices)
+        Return f
+    End Function
+
+    Private Shared Sub Calculate(ByVal f As Form, ByVal total As String, ByVal ParamArray prices() As String)
+        f.Controls("TextBox1").Text = total
+        For i As Integer = 0 To 5
+            f.Controls("TextBox" & (i + 2)).Text = If(i < prices.Length, prices(i), "")
+        Next
+        CType(f.Controls("Button1"), Button).PerformClick()
+    End Sub
+
+    ' Each part stake with its return, then the price of the whole bet.
+    Private Shared Function Results(ByVal f As Form) As String
+        Dim st As String = ""
+        For i As Integer = 0 To 5
+            st += f.Controls("Label" & (i + 5)).Text & "/" & f.Controls("Label" & (i + 11)).Text & " "
+        Next
+        Return st.Replace("/ ", "") & "= " & f.Controls("Label18").Text
+    End Function
+
+    <Fact>
+    Public Sub CalculateDutchesTheTotalStake()
+        Dim f As Form = Calculated(Nothing, "100", "2", "4")
+        Assert.Equal("66.67/133.34 33.33/133.32 = 1.33", Results(f))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub CalculateRules()
+        ' Fractional prices A/B are worth A/B + 1; empty boxes are skipped.
+        Dim f As Form = Calculated("20.1     1", "100", "", "1/1", "3/1")
+        Assert.Equal("66.67/133.34 33.33/133.32 = 1.33", Results(f))
+        f.Close()
+        ' Accuracy: one decimal, and multiples of the smallest stake.
+        f = Calculated("10.1     2", "100", "2", "4")
+        Assert.Equal("66.70/133.40 33.30/133.20 = 1.33", Results(f))
+        f.Close()
+        f = Calculated("15       3", "100", "2", "4")
+        Assert.Equal("65.00/130.00 35.00/140.00 = 1.33", Results(f))
+        f.Close()
+        ' Part stakes under the smallest stake are red, otherwise in the normal colour.
+        f = Calculated("15       1", "10", "2", "4")
+        Assert.Equal(Color.Red, f.Controls("Label5").ForeColor)
+        Calculate(f, "100", "2", "4")
+        Assert.Equal(f.ForeColor, f.Controls("Label5").ForeColor)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub GarbageInputIsNotCalculated()
+        Dim f As Form = Shown()
+        For Each input As String() In {({"1,000", "2", "4"}), ({"100", "2", "abc"}), ({"100", "2", "1"}), ({"100"})}
+            Calculate(f, "100", "2", "4")
+            Calculate(f, input(0), input.Skip(1).ToArray())
+            Assert.Equal("= ", Results(f))
+        Next
+        f.Close()
+        f = Calculated("20.1     1", "100", "2/1", "3/0")
+        Assert.Equal("= ", Results(f))
+        Calculate(f, "100", "2/1", "2.5")
+        Assert.Equal("= ", Results(f))
+        f.Close()
+        f = Calculated("10       3", "100", "2", "4")
+        Assert.Equal("= ", Results(f))
+        f.Close()
+    End Sub
 End Class
