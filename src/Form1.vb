@@ -9,7 +9,7 @@ Public Class Form1
             ' Reads the record at the positions Form3.Button3_Click writes it.
             Dim FS As New System.IO.FileStream("cdc.ini", IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.Read)
             Dim SR As New System.IO.StreamReader(FS)
-            Dim rd As String = SR.ReadLine() & ""
+            Dim rd As String = SR.ReadLine()
             SR.Close()
             FS.Close()
             oddsformat = Mid(rd, 1, 1)
