@@ -78,14 +78,17 @@ Public Class Form3
         Dim txx As String
         Dim tys As String = RTrim(TextBox1.Text)
         txx = ""
-        ' Builds a shape mask where digits become "#" and dots stay "." while other characters are
-        ' dropped. For example, "2.5" gives "#.#".
+        ' Builds a shape mask where digits become "#", dots stay "." and other characters become "?",
+        ' so that no accepted shape holds them. For example, "2.5" gives "#.#".
         For lenk = 1 To Len(tys)
             If InStr("1234567890", Mid(tys, lenk, 1)) > 0 Then
                 txx += "#"
             End If
             If Mid(tys, lenk, 1) = "." Then
                 txx += "."
+            End If
+            If InStr("1234567890.", Mid(tys, lenk, 1)) = 0 Then
+                txx += "?"
             End If
         Next
         ' Each accepted shape yields at most 4 characters. ".5" becomes "0.5", ".125" becomes

@@ -67,7 +67,7 @@ Public Class FormsTests
         Assert.Equal("20.5     3", Saved())
         ' A mistake keeps the smallest stake saved before.
         Dialog(f, "Button2", "Form3", Sub(d)
-                                          d.Controls("TextBox1").Text = "abc"
+                                          d.Controls("TextBox1").Text = "1a"
                                           CType(d.Controls("Button3"), Button).PerformClick()
                                       End Sub)
         f.Close()
