@@ -9,12 +9,12 @@ Public Class Form1
             ' Reads the record at the positions Form3.Button3_Click writes it.
             Dim FS As New System.IO.FileStream("cdc.ini", IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.Read)
             Dim SR As New System.IO.StreamReader(FS)
-            Dim rd As String = SR.ReadLine()
+            Dim record As String = SR.ReadLine()
             SR.Close()
             FS.Close()
-            oddsformat = Mid(rd, 1, 1)
-            smallest = RTrim(Mid(rd, 2, 8))
-            accuracy = Mid(rd, 10, 1)
+            oddsformat = Mid(record, 1, 1)
+            smallest = RTrim(Mid(record, 2, 8))
+            accuracy = Mid(record, 10, 1)
         End If
     End Sub
 

@@ -61,8 +61,8 @@ Public Class Form3
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' The record is 10 characters: 1 is the odds format, 2 to 5 the smallest stake, 6 to 9
         ' spaces, and 10 the accuracy.
-        Dim wr As String = Space(10)
-        Mid$(wr, 1, 1) = oddsformat
+        Dim record As String = Space(10)
+        Mid$(record, 1, 1) = oddsformat
         ' If no button is checked, the current accuracy is kept.
         If RadioButton1.Checked = True Then
             accuracy = "1"
@@ -73,66 +73,66 @@ Public Class Form3
         If RadioButton3.Checked = True Then
             accuracy = "3"
         End If
-        Mid$(wr, 10, 1) = accuracy
-        Dim lenk As Integer
-        Dim txx As String
-        Dim tys As String = RTrim(TextBox1.Text)
-        txx = ""
+        Mid$(record, 10, 1) = accuracy
+        Dim position As Integer
+        Dim mask As String
+        Dim typed As String = RTrim(TextBox1.Text)
+        mask = ""
         ' Builds a shape mask where digits become "#", dots stay "." and other characters become "?",
         ' so that no accepted shape holds them. For example, "2.5" gives "#.#".
-        For lenk = 1 To Len(tys)
-            If InStr("1234567890", Mid(tys, lenk, 1)) > 0 Then
-                txx += "#"
+        For position = 1 To Len(typed)
+            If InStr("1234567890", Mid(typed, position, 1)) > 0 Then
+                mask += "#"
             End If
-            If Mid(tys, lenk, 1) = "." Then
-                txx += "."
+            If Mid(typed, position, 1) = "." Then
+                mask += "."
             End If
-            If InStr("1234567890.", Mid(tys, lenk, 1)) = 0 Then
-                txx += "?"
+            If InStr("1234567890.", Mid(typed, position, 1)) = 0 Then
+                mask += "?"
             End If
         Next
         ' Each accepted shape yields at most 4 characters. ".5" becomes "0.5", ".125" becomes
         ' "0.12" and "12." becomes "12". Other shapes leave smallest unchanged.
-        If txx = "#" Then
-            smallest = tys
-        ElseIf txx = "##" Then
-            smallest = tys
-        ElseIf txx = "###" Then
-            smallest = tys
-        ElseIf txx = "####" Then
-            smallest = tys
-        ElseIf txx = ".#" Then
-            smallest = "0" & tys
-        ElseIf txx = ".##" Then
-            smallest = "0" & tys
-        ElseIf txx = ".###" Then
-            smallest = "0" & Mid(tys, 1, 3)
-        ElseIf txx = "#." Then
-            smallest = Mid(tys, 1, 1)
-        ElseIf txx = "#.#" Then
-            smallest = tys
-        ElseIf txx = "#.##" Then
-            smallest = tys
-        ElseIf txx = "##." Then
-            smallest = Mid(tys, 1, 2)
-        ElseIf txx = "##.#" Then
-            smallest = tys
-        ElseIf txx = "###." Then
-            smallest = Mid(tys, 1, 3)
+        If mask = "#" Then
+            smallest = typed
+        ElseIf mask = "##" Then
+            smallest = typed
+        ElseIf mask = "###" Then
+            smallest = typed
+        ElseIf mask = "####" Then
+            smallest = typed
+        ElseIf mask = ".#" Then
+            smallest = "0" & typed
+        ElseIf mask = ".##" Then
+            smallest = "0" & typed
+        ElseIf mask = ".###" Then
+            smallest = "0" & Mid(typed, 1, 3)
+        ElseIf mask = "#." Then
+            smallest = Mid(typed, 1, 1)
+        ElseIf mask = "#.#" Then
+            smallest = typed
+        ElseIf mask = "#.##" Then
+            smallest = typed
+        ElseIf mask = "##." Then
+            smallest = Mid(typed, 1, 2)
+        ElseIf mask = "##.#" Then
+            smallest = typed
+        ElseIf mask = "###." Then
+            smallest = Mid(typed, 1, 3)
         Else
-            tys = "0.00"
+            typed = "0.00"
         End If
-        Mid$(wr, 2, 4) = smallest
+        Mid$(record, 2, 4) = smallest
         ' Overwrites cdc.ini in the current working directory.
         Dim FS As New System.IO.FileStream("cdc.ini", IO.FileMode.Create, IO.FileAccess.Write, IO.FileShare.None)
         Dim SW As New System.IO.StreamWriter(FS)
-        SW.WriteLine(wr)
+        SW.WriteLine(record)
         SW.Close()
         FS.Close()
-        oddsformat = Mid(wr, 1, 1)
+        oddsformat = Mid(record, 1, 1)
         ' RTrim removes the padding spaces from the stake field.
-        smallest = RTrim(Mid(wr, 2, 8))
-        accuracy = Mid(wr, 10, 1)
+        smallest = RTrim(Mid(record, 2, 8))
+        accuracy = Mid(record, 10, 1)
         Me.Close()
     End Sub
 End Class
