@@ -10,7 +10,7 @@ Public Class Form2
 
         ' Each line ends with a single carriage return, so every line break counts as one
         ' character in the offsets used below.
-        nl = Chr(13)
+        nl = vbCr
         st = " Help" & nl
         st += " " & StrDup(7, Chr(150)) & nl
 
